@@ -6,7 +6,7 @@ Imports C1.Win.C1FlexGrid
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Shared log As ApplicationLogFile
+    Private Shared log As New ApplicationLogFile
 
 #Region "Mezclar texto y excel"
 
@@ -250,7 +250,11 @@ Partial Public Class Main
                 ' so the count shown at the end includes them.
                 If Me.contGridMensajes < grid_mensajesparaenviar.Rows.Count Then
                     Me.grid_mensajesparaenviar.Item(contGridMensajes, 0) = Me.contGridMensajes
-                    Me.grid_mensajesparaenviar.Item(contGridMensajes, 1) = fechaDatetime.ToShortDateString
+                    If (Me.chk_enviarahora.Checked) Then
+                        Me.grid_mensajesparaenviar.Item(contGridMensajes, 1) = fechaDatetime.ToShortDateString
+                    Else
+                        Me.grid_mensajesparaenviar.Item(contGridMensajes, 1) = cellFecha.Text
+                    End If
 
                     Me.grid_mensajesparaenviar.Item(contGridMensajes, 2) = Telefono
                     Me.grid_mensajesparaenviar.Item(contGridMensajes, 3) = MensajeRecortado

@@ -492,6 +492,8 @@ Partial Public Class Main
 
     Private Sub ListasBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListasBindingSource.PositionChanged
         Dim idL As Integer
+        ' An empty list of lists leaves the position at -1, with no row to read.
+        If ListasBindingSource.Position < 0 Then Exit Sub
         ' The id comes from the listas row at the binding source position. The numbers, count,
         ' last load date and name shown below all follow from it.
         idL = ds_plantillas.listas.Rows(ListasBindingSource.Position()).Item("id")

@@ -180,7 +180,7 @@ Partial Public Class Main
         ' Creates a new instance of Microsoft Excel.
         xlApp = New Microsoft.Office.Interop.Excel.Application
         Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook
-        xlWorkbook = xlApp.Workbooks.Open("C:\file.xls")
+        xlWorkbook = xlApp.Workbooks.Open(archivo)
         Dim xlMultiRanges(,) As Object
         ' Enumerates the work sheets
         Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet
