@@ -452,6 +452,10 @@ Partial Public Class Main
             ' saved with the row.
             Me.IdusuarioTextBox.Text = My.Settings.idusuario
             Me.FechaDateTimePicker.Value = Now
+            ' Mono's EndEdit does not read the bound controls back into the row, so they are written first.
+            For Each control As Control In {TextoTextBox, FechaDateTimePicker, IdusuarioTextBox}
+                control.DataBindings(0).WriteValue()
+            Next
             Me.PlantillasBindingSourceConfig.EndEdit()
             ' UpdateAll sends every pending insert, update and delete in Ds_configuracion, not
             ' only the current template.

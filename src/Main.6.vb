@@ -10,6 +10,13 @@ Partial Public Class Main
         mostrarEstadoConexion(testConexion())
         ' The dashboard is refreshed on every tick (ActualizarDashboard).
         timerIndicadores.Start()
+        ' Mono binds a control only once it has a window handle: the templates screen's bound controls,
+        ' hidden ones included, get theirs now.
+        For Each control As Control In {TextoTextBox, FechaDateTimePicker, IdusuarioTextBox}
+            Dim ventana As IntPtr = control.Handle
+        Next
+        ' Mono's AddNew leaves the position where it was: the new template becomes the current row.
+        AddHandler PlantillasBindingSourceConfig.ListChanged, Sub(origen, cambio) If cambio.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then PlantillasBindingSourceConfig.Position = cambio.NewIndex
     End Sub
 
     ''' <summary>
