@@ -245,4 +245,15 @@ Public Class MainTests
         Assert.StartsWith(Now.ToString("yyyy-MM-dd"), IO.File.ReadAllLines(archivo).Last())
     End Sub
 
+    <Fact>
+    Public Sub LosAjustesGuardadosConservanSusValores()
+        Dim ajustes = SMSengine_cliente.My.MySettings.Default
+        ajustes.archivo = "ultimo.xls"
+        ajustes.Save()
+        ajustes.Reload()
+        Assert.Equal("ultimo.xls", ajustes.archivo)
+        Assert.Equal("PYME", ajustes.licVersion)
+        Assert.Equal("160", ajustes.limiteTextoMensaje)
+    End Sub
+
 End Class

@@ -1,8 +1,24 @@
 Namespace My
 
     'This class allows you to handle specific events on the settings class:
+    ' The SettingsLoaded event is raised after the setting values are loaded.
     ' The SettingsSaving event is raised before the setting values are saved.
     Partial Public NotInheritable Class MySettings
+
+        ''' <summary>
+        ''' Mono's provider hides the user settings of the .exe.config behind their defaults: a value
+        ''' still at its default takes the one that the .exe.config gives.
+        ''' </summary>
+        Private Sub MySettings_SettingsLoaded(sender As Object, e As System.Configuration.SettingsLoadedEventArgs) Handles Me.SettingsLoaded
+            Dim seccion = TryCast(System.Configuration.ConfigurationManager.GetSection("userSettings/" & GetType(MySettings).FullName), System.Configuration.ClientSettingsSection)
+            If seccion Is Nothing Then Return
+            For Each elemento As System.Configuration.SettingElement In seccion.Settings
+                Dim valor As System.Configuration.SettingsPropertyValue = Me.PropertyValues(elemento.Name)
+                If valor IsNot Nothing AndAlso Object.Equals(valor.SerializedValue, valor.Property.DefaultValue) Then
+                    valor.PropertyValue = System.ComponentModel.TypeDescriptor.GetConverter(valor.Property.PropertyType).ConvertFromInvariantString(elemento.Value.ValueXml.InnerText)
+                End If
+            Next
+        End Sub
 
         ''' <summary>
         ''' Mono's settings provider writes an empty value for every user setting that did not change,
