@@ -196,8 +196,11 @@ Namespace C1.Win.C1Ribbon
             End Get
         End Property
 
+        ''' <summary>As in Windows Forms, a number typed and not yet confirmed is taken.</summary>
         Public Property Value As Decimal
             Get
+                Dim typed As Decimal
+                If Decimal.TryParse(Box.Text, typed) AndAlso typed <> Box.Value Then Box.Value = Math.Max(Box.Minimum, Math.Min(Box.Maximum, typed))
                 Return Box.Value
             End Get
             Set(value As Decimal)
