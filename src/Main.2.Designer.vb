@@ -1029,7 +1029,6 @@ Partial Class Main
         Me.SfDataGrid1.Columns.Add(GridNumericColumn9)
         Me.SfDataGrid1.Columns.Add(GridNumericColumn10)
         Me.SfDataGrid1.Columns.Add(GridNumericColumn11)
-        Me.SfDataGrid1.ContextMenuStrip = Me.MenuCargados
         Me.SfDataGrid1.DataMember = "estadoEnviosHoy"
         Me.SfDataGrid1.DataSource = Me.DsmensajesBindingSource
         Me.SfDataGrid1.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1204,6 +1203,7 @@ Partial Class Main
         Me.gridCargados.Columns.Add(GridNumericColumn20)
         Me.gridCargados.Columns.Add(GridNumericColumn21)
         Me.gridCargados.Columns.Add(GridNumericColumn22)
+        Me.gridCargados.ContextMenuStrip = Me.MenuCargados
         Me.gridCargados.DataMember = "estadoTodosEnvios"
         Me.gridCargados.DataSource = Me.DsmensajesBindingSource
         Me.gridCargados.Location = New System.Drawing.Point(2, 2)

@@ -209,6 +209,7 @@ Partial Public Class Main
         Try
             ' The load history is filtered by date range and the current user.
             Me.EstadoTodosEnviosTableAdapter.FillByFechas(Me.Ds_mensajes.estadoTodosEnvios, dateDesde3.Value, dateHasta3.Value, My.Settings.idusuario)
+            Me.LogCargadeDatosTableAdapter.FillByRangodeFechas(Me.Ds_mensajes.logCargadeDatos, dateDesde3.Value, dateHasta3.Value)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error: Actualizar historico de cargas", MessageBoxButtons.OK, MessageBoxIcon.Error)
             log.WriteErrorToLog("Error: Actualizar historico de cargas" & ex.Message)

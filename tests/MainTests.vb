@@ -136,6 +136,8 @@ Public Class MainTests
             main.dateHasta3.Value = Today.AddDays(1)
             Llamar(main, "butActualizar21_Click", Nothing, EventArgs.Empty)
             Assert.Equal(2, main.gridCargados.Rows.Count)
+            Assert.Contains(main.Ds_mensajes.logCargadeDatos.Rows.Cast(Of DataRow), Function(f) CInt(f("id")) = carga)
+            Assert.Same(main.MenuCargados, main.gridCargados.ContextMenuStrip)
 
             Elegir(main.gridCargados, carga)
             Llamar(main, "menuReenviarCola_Click", Nothing, EventArgs.Empty)
