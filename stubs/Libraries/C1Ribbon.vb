@@ -84,6 +84,11 @@ Namespace C1.Win.C1Ribbon
 
         Protected Overridable Sub ShowImage()
         End Sub
+
+        Friend Shared Sub AddView(host As Control, index As Integer, item As RibbonItem)
+            host.Controls.Add(item.View)
+            host.Controls.SetChildIndex(item.View, index)
+        End Sub
     End Class
 
     ''' <summary>An item with a caption to the left of its input control.</summary>
@@ -317,18 +322,18 @@ Namespace C1.Win.C1Ribbon
         End Property
     End Class
 
-    Public Class RibbonItemCollection
-        Inherits Collection(Of RibbonItem)
-        Private ReadOnly host As Control
+    ''' <summary>A list that shows each item as it is added.</summary>
+    Public Class RibbonCollection(Of T)
+        Inherits Collection(Of T)
+        Private ReadOnly added As Action(Of Integer, T)
 
-        Friend Sub New(host As Control)
-            Me.host = host
+        Friend Sub New(added As Action(Of Integer, T))
+            Me.added = added
         End Sub
 
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonItem)
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
-            host.Controls.Add(item.View)
-            host.Controls.SetChildIndex(item.View, index)
+            added(index, item)
         End Sub
     End Class
 
@@ -340,11 +345,11 @@ Namespace C1.Win.C1Ribbon
 
         Public Sub New()
             Box.Controls.Add(flow)
-            Items = New RibbonItemCollection(flow)
+            Items = New RibbonCollection(Of RibbonItem)(Sub(index, item) RibbonItem.AddView(flow, index, item))
         End Sub
 
         Public Property Name As String
-        Public ReadOnly Property Items As RibbonItemCollection
+        Public ReadOnly Property Items As RibbonCollection(Of RibbonItem)
 
         Public Property Text As String
             Get
@@ -356,21 +361,6 @@ Namespace C1.Win.C1Ribbon
         End Property
     End Class
 
-    Public Class RibbonGroupCollection
-        Inherits Collection(Of RibbonGroup)
-        Private ReadOnly host As Control
-
-        Friend Sub New(host As Control)
-            Me.host = host
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonGroup)
-            MyBase.InsertItem(index, item)
-            host.Controls.Add(item.Box)
-            item.Box.BringToFront()
-        End Sub
-    End Class
-
     ''' <summary>A ribbon tab: a page of groups. Picking it in the ribbon raises Select.</summary>
     Public Class RibbonTab
         Inherits Component
@@ -378,11 +368,14 @@ Namespace C1.Win.C1Ribbon
         Public Event [Select] As EventHandler
 
         Public Sub New()
-            Groups = New RibbonGroupCollection(Page)
+            Groups = New RibbonCollection(Of RibbonGroup)(Sub(index, group)
+                                                             Page.Controls.Add(group.Box)
+                                                             group.Box.BringToFront()
+                                                         End Sub)
         End Sub
 
         Public Property Name As String
-        Public ReadOnly Property Groups As RibbonGroupCollection
+        Public ReadOnly Property Groups As RibbonCollection(Of RibbonGroup)
         Public Property Image As Image
 
         Public Property Text As String
@@ -399,33 +392,19 @@ Namespace C1.Win.C1Ribbon
         End Sub
     End Class
 
-    Public Class RibbonTabCollection
-        Inherits Collection(Of RibbonTab)
-        Private ReadOnly changed As Action
-
-        Friend Sub New(changed As Action)
-            Me.changed = changed
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonTab)
-            MyBase.InsertItem(index, item)
-            changed()
-        End Sub
-    End Class
-
     Public Class RibbonContextualTabGroup
         Inherits Component
         Private _visible As Boolean = True
         Friend Owner As C1Ribbon
 
         Public Sub New()
-            Tabs = New RibbonTabCollection(Sub() If Owner IsNot Nothing Then Owner.ShowTabs())
+            Tabs = New RibbonCollection(Of RibbonTab)(Sub(index, tab) If Owner IsNot Nothing Then Owner.ShowTabs())
         End Sub
 
         Public Property Name As String
         Public Property Text As String
         Public Property Color As ContextualTabColor
-        Public ReadOnly Property Tabs As RibbonTabCollection
+        Public ReadOnly Property Tabs As RibbonCollection(Of RibbonTab)
 
         Public Property Visible As Boolean
             Get
@@ -436,21 +415,6 @@ Namespace C1.Win.C1Ribbon
                 If Owner IsNot Nothing Then Owner.ShowTabs()
             End Set
         End Property
-    End Class
-
-    Public Class RibbonContextualTabGroupCollection
-        Inherits Collection(Of RibbonContextualTabGroup)
-        Private ReadOnly owner As C1Ribbon
-
-        Friend Sub New(owner As C1Ribbon)
-            Me.owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonContextualTabGroup)
-            MyBase.InsertItem(index, item)
-            item.Owner = owner
-            owner.ShowTabs()
-        End Sub
     End Class
 
     Public Class RibbonApplicationMenu
@@ -487,11 +451,14 @@ Namespace C1.Win.C1Ribbon
             Dock = DockStyle.Top
             Height = 153
             Controls.Add(strip)
-            ContextualTabGroups = New RibbonContextualTabGroupCollection(Me)
+            ContextualTabGroups = New RibbonCollection(Of RibbonContextualTabGroup)(Sub(index, group)
+                                                                                       group.Owner = Me
+                                                                                       ShowTabs()
+                                                                                   End Sub)
             AddHandler strip.SelectedIndexChanged, Sub(s, e) If strip.SelectedIndex >= 0 Then shown(strip.SelectedIndex).OnSelect()
         End Sub
 
-        Public ReadOnly Property ContextualTabGroups As RibbonContextualTabGroupCollection
+        Public ReadOnly Property ContextualTabGroups As RibbonCollection(Of RibbonContextualTabGroup)
         Public Property ApplicationMenuHolder As RibbonApplicationMenu
         Public Property ConfigToolBarHolder As RibbonConfigToolBar
         Public Property QatHolder As RibbonQat
@@ -527,10 +494,10 @@ Namespace C1.Win.C1Ribbon
             Dock = DockStyle.Bottom
             Height = 22
             WrapContents = False
-            LeftPaneItems = New RibbonItemCollection(Me)
+            LeftPaneItems = New RibbonCollection(Of RibbonItem)(Sub(index, item) RibbonItem.AddView(Me, index, item))
         End Sub
 
-        Public ReadOnly Property LeftPaneItems As RibbonItemCollection
+        Public ReadOnly Property LeftPaneItems As RibbonCollection(Of RibbonItem)
         Public Property VisualStyle As VisualStyle
     End Class
 
