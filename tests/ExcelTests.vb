@@ -145,4 +145,23 @@ Public Class ExcelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LibroDeNumerosSeLeeConExcel()
+        Dim salida As New IO.StringWriter()
+        Dim anterior As IO.TextWriter = Console.Out
+        Using dialogos As New Dialogos(), main = NuevaMain(NuevoUsuario())
+            Console.SetOut(salida)
+            Try
+                Llamar(main, "cargarNumeros", Libro)
+            Finally
+                Console.SetOut(anterior)
+            End Try
+        End Using
+        Dim lineas As String() = salida.ToString().Split({Environment.NewLine}, StringSplitOptions.None)
+        Assert.Equal("Dimension 0: 4", lineas(1))
+        Assert.Equal("Dimension 1: 5", lineas(2))
+        Assert.StartsWith("1122334455 Ana ", lineas(3))
+        Assert.Equal("3344 Malo no es fecha 2-2-2025 Mensaje propio cuatro ", lineas(6))
+    End Sub
+
 End Class
