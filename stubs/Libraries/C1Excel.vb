@@ -87,7 +87,6 @@ Namespace C1.C1Excel
         End Sub
 
         Public ReadOnly Property Book As C1XLBook
-        Public Property Name As String
         Public ReadOnly Property Rows As New Collection(Of XLRow)
         Public ReadOnly Property Columns As New Collection(Of XLColumn)
         Public Property DefaultRowHeight As Integer = 300
@@ -134,7 +133,7 @@ Namespace C1.C1Excel
         ''' <summary>An empty book has one empty sheet.</summary>
         Public Sub Clear()
             Sheets.Clear()
-            Sheets.Add(New XLSheet(Me) With {.Name = "Sheet1"})
+            Sheets.Add(New XLSheet(Me))
         End Sub
 
         ''' <summary>Reads every sheet of an .xls or .xlsx file: the used range, each value with its type.</summary>
@@ -143,7 +142,7 @@ Namespace C1.C1Excel
             Using stream As FileStream = File.Open(fileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite),
                   reader As IExcelDataReader = ExcelReaderFactory.CreateReader(stream)
                 Do
-                    Dim sheet As New XLSheet(Me) With {.Name = reader.Name}
+                    Dim sheet As New XLSheet(Me)
                     Dim row As Integer = 0
                     Do While reader.Read()
                         For col As Integer = 0 To reader.FieldCount - 1

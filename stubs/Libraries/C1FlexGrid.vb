@@ -60,20 +60,10 @@ Namespace C1.Win.C1FlexGrid
     End Class
 
     Public Class CellStyleCollection
-        Private ReadOnly grid As C1FlexGrid
-        Private ReadOnly named As New Dictionary(Of String, CellStyle)
-
-        Friend Sub New(grid As C1FlexGrid)
-            Me.grid = grid
-            Fixed = New CellStyle With {.Name = "Fixed"}
-        End Sub
-
-        Public ReadOnly Property Fixed As CellStyle
+        Public ReadOnly Property Fixed As New CellStyle With {.Name = "Fixed"}
 
         Public Function Add(name As String) As CellStyle
-            Dim style As New CellStyle With {.Name = name}
-            named(name) = style
-            Return style
+            Return New CellStyle With {.Name = name}
         End Function
     End Class
 
@@ -275,7 +265,6 @@ Namespace C1.Win.C1FlexGrid
         Inherits DataGridView
         Private ReadOnly _rows As RowCollection
         Private ReadOnly _cols As ColumnCollection
-        Private ReadOnly cellStyles As New Dictionary(Of Point, CellStyle)
         Private _columnInfo As String
 
         Public Sub New()
@@ -283,7 +272,6 @@ Namespace C1.Win.C1FlexGrid
             AllowUserToDeleteRows = False
             _rows = New RowCollection(Me)
             _cols = New ColumnCollection(Me)
-            Styles = New CellStyleCollection(Me)
             _cols.Count = 10
             _rows.Count = 50
             AddHandler CurrentCellChanged, AddressOf MoveBindingPosition
@@ -307,7 +295,7 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
 
-        Public ReadOnly Property Styles As CellStyleCollection
+        Public ReadOnly Property Styles As New CellStyleCollection()
         Public Property AllowEditing As Boolean
             Get
                 Return Not [ReadOnly]
@@ -374,15 +362,13 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
+        ''' <summary>No cell has a style of its own here.</summary>
         Public Function GetCellStyle(row As Integer, col As Integer) As CellStyle
-            Dim style As CellStyle = Nothing
-            cellStyles.TryGetValue(New Point(col, row), style)
-            Return style
+            Return Nothing
         End Function
 
-        ''' <summary>Empties every cell, the fixed header cells included, and drops the cell styles.</summary>
+        ''' <summary>Empties every cell, the fixed header cells included.</summary>
         Public Sub Clear()
-            cellStyles.Clear()
             For Each column As DataGridViewColumn In Columns
                 column.HeaderText = String.Empty
             Next
