@@ -229,7 +229,7 @@ Friend Class Session
     Private Function Execute(sql As String, parameters As List(Of Parameter), doneToken As Byte) As Boolean
         Dim dates As New HashSet(Of String)(parameters.Where(Function(p) p.IsDate).Select(Function(p) p.Name.ToLowerInvariant()))
         Dim rowCount As Long = 0
-        SyncLock Program.Lock()
+        SyncLock Program.Gate
             For Each statement In Translator.Split(sql)
                 Try
                     statement = Translator.Rewrite(statement, dates).Replace("@@ROWCOUNT", rowCount.ToString())
