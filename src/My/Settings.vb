@@ -6,10 +6,15 @@ Namespace My
     Partial Public NotInheritable Class MySettings
 
         ''' <summary>
-        ''' Mono's provider hides the user settings of the .exe.config behind their defaults: a value
-        ''' still at its default takes the one that the .exe.config gives.
+        ''' Mono's provider hides the user settings of the .exe.config behind their defaults, and reads
+        ''' no connection string from its connectionStrings: a user setting still at its default takes
+        ''' the value that the .exe.config gives, and a connection string the one named after it.
         ''' </summary>
         Private Sub MySettings_SettingsLoaded(sender As Object, e As System.Configuration.SettingsLoadedEventArgs) Handles Me.SettingsLoaded
+            For Each valor As System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                Dim cadena = System.Configuration.ConfigurationManager.ConnectionStrings(GetType(MySettings).FullName & "." & valor.Name)
+                If cadena IsNot Nothing Then valor.PropertyValue = cadena.ConnectionString
+            Next
             Dim seccion = TryCast(System.Configuration.ConfigurationManager.GetSection("userSettings/" & GetType(MySettings).FullName), System.Configuration.ClientSettingsSection)
             If seccion Is Nothing Then Return
             For Each elemento As System.Configuration.SettingElement In seccion.Settings
