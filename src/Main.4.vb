@@ -73,6 +73,7 @@ Partial Public Class Main
             If My.Settings.idusuario > 0 Then
                 Me.EstadoEnviosHoyTableAdapter.Fill(Me.Ds_mensajes.estadoEnviosHoy, My.Settings.idusuario)
                 Me.EstadoTodosEnviosTableAdapter.Fill(Me.Ds_mensajes.estadoTodosEnvios, My.Settings.idusuario)
+                Me.VEnviosxHoraTableAdapter.Fill(Me.Ds_mensajes.vEnviosxHora)
 
                 Me.txtContarTodosMisSmsHoy.Text = daQueries.contarMisMensajesdeHoy(My.Settings.idusuario).ToString
                 Me.contarMisEnviadosHoy.Text = daQueries.contarMisMensajesEnviadosHoy(My.Settings.idusuario).ToString

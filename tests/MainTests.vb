@@ -50,11 +50,18 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub DashboardMuestraLosContadoresDeHoy()
+    Public Sub DashboardMuestraLosContadoresDeHoyYLosEnviosPorHora()
         Dim usuario = NuevoUsuario()
         Dim carga = NuevaCarga(usuario)
         NuevoMensaje(usuario, carga, "PENDIENTE", Now)
         NuevoMensaje(usuario, carga, "ENVIADO", Now, Now)
+        ' Envios por hora counts every user's messages: these are sent on a day of their own.
+        Dim dia As Date = Today.AddYears(-20).AddDays(Environment.TickCount Mod 3000)
+        Dim otro = NuevoUsuario()
+        For Each enviado In {dia.AddHours(9), dia.AddHours(9.5), dia.AddHours(14)}
+            NuevoMensaje(otro, 0, "ENVIADO", dia, enviado)
+        Next
+        NuevoMensaje(otro, 0, "PENDIENTE", dia)
         Using dialogos As New Dialogos(), main = NuevaMain(usuario)
             Llamar(main, "btnActualizarDashboard_Click", Nothing, EventArgs.Empty)
 
@@ -63,6 +70,9 @@ Public Class MainTests
             Assert.Equal("1", main.contarMisSinEnviar.Text)
             Assert.Equal(carga, main.Ds_mensajes.estadoEnviosHoy.Rows(0)("Id"))
             Assert.Equal(2, main.Ds_mensajes.estadoTodosEnvios.Rows.Count)
+            ' A message not yet sent would show as a row without fecha.
+            Dim porHora = main.Ds_mensajes.vEnviosxHora.Where(Function(f) f.IsfechaNull OrElse f.fecha = dia).Select(Function(f) f("hora") & ": " & f("mensajes"))
+            Assert.Equal({"14: 1", "9: 2"}, porHora.OrderBy(Function(t) t))
             Assert.Same(main.tabDashboardEnvios, main.tabCont.SelectedTab)
             Assert.Empty(dialogos.Vistos)
         End Using

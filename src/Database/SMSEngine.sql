@@ -80,3 +80,10 @@ CREATE TABLE [dbo].[plantillas] (
     [idusuario] nvarchar(50) NULL
 )
 GO
+
+CREATE VIEW [dbo].[vEnviosxHora] AS
+SELECT CAST(sent AS date) AS fecha, DATEPART(hour, sent) AS hora, COUNT(*) AS mensajes
+FROM [dbo].[messages]
+WHERE sent IS NOT NULL
+GROUP BY CAST(sent AS date), DATEPART(hour, sent)
+GO
