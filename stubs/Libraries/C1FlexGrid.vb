@@ -232,6 +232,8 @@ Namespace C1.Win.C1FlexGrid
             Set(value As Integer)
                 If grid.DataSource IsNot Nothing Then Return
                 Dim wanted As Integer = Math.Max(0, value - _fixed)
+                ' Mono keeps painting from the column scrolled to, even once it is removed: scroll back first.
+                If grid.ColumnCount > wanted AndAlso grid.RowCount > 0 Then grid.CurrentCell = DirectCast(grid, DataGridView)(0, 0)
                 Do While grid.ColumnCount > wanted
                     grid.Columns.RemoveAt(grid.ColumnCount - 1)
                 Loop
