@@ -146,9 +146,9 @@ Partial Public Class Main
                 Else
 
                     ' In column mode the whole message is that cell's value, and no placeholders
-                    ' are replaced.
+                    ' are replaced. A missing cell leaves the text empty.
                     cell3 = sheet.GetCell(contadorFilas, columnamensaje)
-                    textoFinal = cell3.Value
+                    textoFinal = If(cell3 Is Nothing, String.Empty, cell3.Value)
 
                 End If
 
@@ -174,8 +174,6 @@ Partial Public Class Main
                     ' After 50 recorded errors, later rows skip every check below and go through
                     ' with the phone, date and text as read.
                     If Me.contErrores < 50 Then
-                        grid_errores.Item(contErrores, 0) = contErrores
-
                         If Not (cell2 Is Nothing) Then
                             Telefono = cell2.Value
                             Dim myString As String = cell2.Value
@@ -206,16 +204,14 @@ Partial Public Class Main
                         End If
 
                         If Not (Me.chk_enviarahora.Checked) Then
-                            If Not (cellFecha Is Nothing) Then
-                                ' Only a date cell that is present is checked. IsDate uses the
-                                ' current culture, unlike the template dates above. An invalid
-                                ' date drops the row.
-                                If Not (IsDate(cellFecha.Value)) Then
-                                    contErrores += 1
-                                    grid_errores.Item(contErrores, 1) = "Error en fila:" & (contadorFilas + 1).ToString & " - Fecha invalida:" & cellFecha.Value.ToString
-                                    contIgnorados += 1
-                                    Continue For
-                                End If
+                            ' A missing date cell counts as an invalid date. IsDate uses the
+                            ' current culture, unlike the template dates above. An invalid date
+                            ' drops the row.
+                            If cellFecha Is Nothing OrElse Not (IsDate(cellFecha.Value)) Then
+                                contErrores += 1
+                                grid_errores.Item(contErrores, 1) = "Error en fila:" & (contadorFilas + 1).ToString & " - Fecha invalida:" & cellFecha?.Text
+                                contIgnorados += 1
+                                Continue For
                             End If
 
                         End If
@@ -238,7 +234,7 @@ Partial Public Class Main
                     If (Me.chk_enviarahora.Checked) Then
                         Me.grid_previewMensajes.Item(contGridMensajes, 1) = Now.ToShortDateString
                     Else
-                        Me.grid_previewMensajes.Item(contGridMensajes, 1) = cellFecha.Text
+                        Me.grid_previewMensajes.Item(contGridMensajes, 1) = cellFecha?.Text
                     End If
 
                     Me.grid_previewMensajes.Item(contGridMensajes, 2) = Telefono
@@ -253,7 +249,7 @@ Partial Public Class Main
                     If (Me.chk_enviarahora.Checked) Then
                         Me.grid_mensajesparaenviar.Item(contGridMensajes, 1) = fechaDatetime.ToShortDateString
                     Else
-                        Me.grid_mensajesparaenviar.Item(contGridMensajes, 1) = cellFecha.Text
+                        Me.grid_mensajesparaenviar.Item(contGridMensajes, 1) = cellFecha?.Text
                     End If
 
                     Me.grid_mensajesparaenviar.Item(contGridMensajes, 2) = Telefono
@@ -269,6 +265,10 @@ Partial Public Class Main
             ' Labels are cleared when there are no errors, so counts from an earlier run do not
             ' stay on screen.
             If Me.contErrores > 0 Then
+                ' Each error row gets its number in the first column; row 0 keeps the captions.
+                For i As Integer = 1 To contErrores
+                    grid_errores.Item(i, 0) = i
+                Next
                 Me.lblErrores.Text = "Se encontraron " & contErrores.ToString & " errores en la carga"
                 Me.lblErrores2.Text = Me.lblErrores.Text
                 Me.lblIgnorados.Text = "Se ignoraron " & contIgnorados.ToString & " filas con errores"
@@ -401,8 +401,8 @@ Partial Public Class Main
                     flex.Item(i, 0) = i
                 Next
                 For i As Integer = 1 To flex.Cols.Count - 1
-                    ' Letter captions: column 1 shows "A", column 2 "B".
-                    flex.Item(0, i) = String.Format("{0}", Chr(&H41 + i - 1))
+                    ' Letter captions as in Excel: column 1 shows "A", column 27 "AA".
+                    flex.Item(0, i) = String.Format("{0}{1}", If(i > 26, Chr(&H40 + (i - 1) \ 26), ""), Chr(&H41 + (i - 1) Mod 26))
                 Next
             End If
         End If

@@ -139,10 +139,10 @@ Partial Public Class Main
                         ' row is skipped too.
                         If Not grid_mensajesparaenviar(i, 1) Is Nothing Then
                             ' The preview grid may have fewer rows than grid_mensajesparaenviar,
-                            ' so a preview row is written only while i is below its row count
-                            ' minus one. For example, with 5 preview rows, only preview rows 1 to
-                            ' 3 change, while every qualifying row in the send grid changes.
-                            If i < grid_previewMensajes.Rows.Count - 1 Then
+                            ' so a preview row is written only while i is below its row count.
+                            ' For example, with 5 preview rows, only preview rows 1 to 4 change,
+                            ' while every qualifying row in the send grid changes.
+                            If i < grid_previewMensajes.Rows.Count Then
                                 grid_previewMensajes(i, 1) = date_cambiarfecha.Value
                             End If
                             grid_mensajesparaenviar(i, 1) = date_cambiarfecha.Value
@@ -315,6 +315,8 @@ Partial Public Class Main
         Dim cont As Integer    'cantidad de elementos de la cola a eliminar
 
         fila = TryCast(gridEnviando.CurrentItem, System.Data.DataRowView)
+        ' With no current row there is no message to resend.
+        If fila Is Nothing Then Exit Sub
         dr = fila.Row
         id = dr("id").ToString
         Me.da_mensajesNuevo.ReprocesarUnMensaje(id)
@@ -510,6 +512,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub btnVaciarLista_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVaciarLista.Click
+        ' With no lists the position is -1, with no list to change.
+        If ListasBindingSource.Position < 0 Then Exit Sub
         If MessageBox.Show(" Realmente desea eliminar todos los números de la lista: " & NombreTextBox.Text, _
                            " Eliminar numeros?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
 
@@ -523,6 +527,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' With no lists the position is -1, with no list to change.
+        If ListasBindingSource.Position < 0 Then Exit Sub
         If MessageBox.Show(" Eliminar números DUPLICADOS de la lista: " & NombreTextBox.Text, _
                            " Eliminar Duplicados?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
 

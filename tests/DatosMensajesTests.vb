@@ -10,7 +10,8 @@ Public Class DatosMensajesTests
         Dim carga = NuevaCarga(usuario)
         NuevoMensaje(usuario, carga, "PENDIENTE", Now)
         NuevoMensaje(usuario, carga, "PENDIENTE", Now)
-        NuevoMensaje(usuario, carga, "ENVIADO", Now, Now)
+        Sql("UPDATE messages SET result = 'ENTREGADO' WHERE id = @p0", NuevoMensaje(usuario, carga, "ENVIADO", Now, Now))
+        Sql("UPDATE messages SET result = 'NO ENTREGADO' WHERE id = @p0", NuevoMensaje(usuario, carga, "ENVIADO", Now, Now))
         NuevoMensaje(usuario, carga, "PENDIENTE", Now.AddDays(-3))
         NuevoMensaje(NuevoUsuario(), carga, "PENDIENTE", Now)
 
@@ -19,31 +20,38 @@ Public Class DatosMensajesTests
 
         Dim fila = Assert.Single(tabla.Rows.Cast(Of ds_mensajes.estadoEnviosHoyRow))
         Assert.Equal(carga, fila.Id)
-        Assert.Equal(3, fila.TotalSmsCargados)
+        Assert.Equal(4, fila.TotalSmsCargados)
         Assert.Equal(2, fila.Pendientes)
-        Assert.Equal(1, fila.Enviados)
-        Assert.Equal(1, fila.Procesados)
+        Assert.Equal(2, fila.Enviados)
+        Assert.Equal(2, fila.Procesados)
+        Assert.Equal(1, fila.EntregaConfirmada)
+        Assert.Equal(1, fila.SinEntregarConfirmado)
         Assert.Equal(Now.ToString("dd/MM/yyyy"), fila.Fecha.Substring(0, 10))
     End Sub
 
     <Fact>
-    Public Sub HistoricoDeCargasPorFechasAgrupaPorEstado()
+    Public Sub HistoricoDeCargasPorFechasUnaFilaPorCarga()
         Dim usuario = NuevoUsuario()
         Dim carga = NuevaCarga(usuario)
         NuevoMensaje(usuario, carga, "PENDIENTE", Now)
         NuevoMensaje(usuario, carga, "CANCELADO", Now)
         NuevoMensaje(usuario, carga, "CANCELADO", Now)
+        Sql("UPDATE messages SET result = 'NO ENTREGADO' WHERE id = @p0", NuevoMensaje(usuario, carga, "ENVIADO", Now, Now))
 
         Dim tabla As New ds_mensajes.estadoTodosEnviosDataTable()
         Dim adaptador As New estadoTodosEnviosTableAdapter()
         adaptador.FillByFechas(tabla, Today.AddDays(-1), Today.AddDays(1), usuario)
-        Assert.Equal(2, tabla.Rows.Count)
-        Assert.Equal(2, tabla.Rows.Cast(Of ds_mensajes.estadoTodosEnviosRow).Sum(Function(f) f.Cancelados))
+        Dim fila = Assert.Single(tabla.Rows.Cast(Of ds_mensajes.estadoTodosEnviosRow))
+        Assert.Equal(2, fila.Cancelados)
+        Assert.Equal(1, fila.Pendientes)
 
         adaptador.FillByFechas(tabla, Today.AddDays(-10), Today.AddDays(-5), usuario)
         Assert.Empty(tabla.Rows)
         adaptador.Fill(tabla, usuario)
-        Assert.Equal(3, tabla.Rows.Cast(Of ds_mensajes.estadoTodosEnviosRow).Sum(Function(f) f.TotalSmsCargados))
+        fila = Assert.Single(tabla.Rows.Cast(Of ds_mensajes.estadoTodosEnviosRow))
+        Assert.Equal(4, fila.TotalSmsCargados)
+        Assert.Equal(0, fila.EntregaConfirmada)
+        Assert.Equal(1, fila.SinEntregarConfirmado)
     End Sub
 
     <Fact>
@@ -74,6 +82,11 @@ Public Class DatosMensajesTests
         Assert.Equal(7, fila.mensajes)
         Assert.Equal(usuario, fila.usuario)
         Assert.Equal("Archivo: a.xls", fila.comentarios)
+
+        adaptador.UpdateFechaReenvio(id)
+        Assert.IsType(Of Date)(Sql("SELECT fechaCuotas FROM logCargadeDatos WHERE id = @p0", id))
+        adaptador.DeleteCarga(id, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Assert.Null(Sql("SELECT id FROM logCargadeDatos WHERE id = @p0", id))
     End Sub
 
     <Fact>

@@ -4,11 +4,16 @@
 '   +54 (11) 5555  Luis   16/01/2030    15-12-2024  Mensaje propio dos
 '   (a blank)      Vacio  17/01/2030    1-1-2025    Mensaje propio tres
 '   3344           Malo   no es fecha   2-2-2025    Mensaje propio cuatro
+' data/faltantes.xlsx: a row with no date and no message between two whole rows.
+'   1122334455  Ana   2030-01-15  Mensaje uno
+'   1133445566  Luis
+'   1144556677  Eva   2030-01-17  Mensaje tres
 Imports SMSengine_cliente
 
 Public Class ExcelTests
 
     Private Shared ReadOnly Libro As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ExcelTests).Assembly.Location), "data", "clientes.xlsx")
+    Private Shared ReadOnly Faltantes As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ExcelTests).Assembly.Location), "data", "faltantes.xlsx")
 
     Private Shared Function ConLibro(usuario As String, Optional archivo As String = Nothing) As Main
         Dim main = NuevaMain(usuario)
@@ -72,6 +77,14 @@ Public Class ExcelTests
             Assert.Equal(fechas, Columna(main.grid_previewMensajes, 1))
             Assert.Contains("Fecha invalida:no es fecha", String.Join("|", Columna(main.grid_errores, 1)))
             Assert.Equal("Se ignoraron 2 filas con errores", main.lblIgnorados.Text)
+
+            ' A row with no date cell is ignored as an invalid date; the other rows go on.
+            Llamar(main, "CargarArchivoExcel", Faltantes)
+            Llamar(main, "btnGenerarMensajes_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"1122334455", "1144556677"}, Columna(main.grid_mensajesparaenviar, 2))
+            Assert.Equal({"2030-01-15", "2030-01-17"}, Columna(main.grid_mensajesparaenviar, 1))
+            Assert.Equal("Error en fila:2 - Fecha invalida:", Assert.Single(Columna(main.grid_errores, 1)))
+            Assert.Empty(dialogos.Vistos)
         End Using
     End Sub
 
@@ -85,6 +98,13 @@ Public Class ExcelTests
 
             Assert.Equal("Mensaje propio uno COOPERATIVA", Columna(main.grid_mensajesparaenviar, 3)(0))
             Assert.Equal(3, Columna(main.grid_mensajesparaenviar, 3).Length)
+
+            ' A missing message cell gives that row an empty text, and the other rows keep theirs.
+            Llamar(main, "CargarArchivoExcel", Faltantes)
+            main.num_columnamensajes.Value = 4
+            Llamar(main, "btnGenerarMensajes_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"Mensaje uno COOPERATIVA", " COOPERATIVA", "Mensaje tres COOPERATIVA"}, Columna(main.grid_mensajesparaenviar, 3))
+            Assert.Empty(dialogos.Vistos)
         End Using
     End Sub
 

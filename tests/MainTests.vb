@@ -33,6 +33,9 @@ Public Class MainTests
                 Assert.Equal(dialogos.Entrada, Campo(main, "textConnstring").Text)
                 Assert.Equal("Desconectado", Campo(main, "rib_status2").Text)
                 Assert.Equal("Desconectado..", Campo(main, "rib_status").Text)
+                ' The string is kept in the program's .exe.config for the next start.
+                Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(SMSengine_cliente.Main).Assembly.Location)
+                Assert.Equal(dialogos.Entrada, config.ConnectionStrings.ConnectionStrings("SMSengine_cliente.My.MySettings.SMSEngineConnectionString").ConnectionString)
 
                 dialogos.Entrada = buena
                 Llamar(main, "btnConexion_Click", Nothing, EventArgs.Empty)
@@ -69,7 +72,7 @@ Public Class MainTests
             Assert.Equal("1", main.contarMisEnviadosHoy.Text)
             Assert.Equal("1", main.contarMisSinEnviar.Text)
             Assert.Equal(carga, main.Ds_mensajes.estadoEnviosHoy.Rows(0)("Id"))
-            Assert.Equal(2, main.Ds_mensajes.estadoTodosEnvios.Rows.Count)
+            Assert.Equal(2, Assert.Single(main.Ds_mensajes.estadoTodosEnvios.Rows.Cast(Of ds_mensajes.estadoTodosEnviosRow)).TotalSmsCargados)
             ' A message not yet sent would show as a row without fecha.
             Dim porHora = main.Ds_mensajes.vEnviosxHora.Where(Function(f) f.IsfechaNull OrElse f.fecha = dia).Select(Function(f) f("hora") & ": " & f("mensajes"))
             Assert.Equal({"14: 1", "9: 2"}, porHora.OrderBy(Function(t) t))
@@ -86,6 +89,9 @@ Public Class MainTests
         Dim enviado = NuevoMensaje(usuario, 0, "ENVIADO", Now, Now)
         NuevoMensaje(usuario, 0, "PENDIENTE", Now.AddDays(-5))
         Using dialogos As New Dialogos(), main = NuevaMain(usuario)
+            ' With no current row, resending does nothing.
+            Llamar(main, "ReenviarMensajeToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Empty(dialogos.Vistos)
             main.dateDesde.Value = Today.AddDays(-1)
             main.dateHasta.Value = Today
             Llamar(main, "butActualizar_Click", Nothing, EventArgs.Empty)
@@ -145,7 +151,7 @@ Public Class MainTests
             main.dateDesde3.Value = Today
             main.dateHasta3.Value = Today.AddDays(1)
             Llamar(main, "butActualizar21_Click", Nothing, EventArgs.Empty)
-            Assert.Equal(2, main.gridCargados.Rows.Count)
+            Assert.Equal(1, main.gridCargados.Rows.Count)
             Assert.Contains(main.Ds_mensajes.logCargadeDatos.Rows.Cast(Of DataRow), Function(f) CInt(f("id")) = carga)
             Assert.Same(main.MenuCargados, main.gridCargados.ContextMenuStrip)
 
@@ -204,6 +210,12 @@ Public Class MainTests
             Assert.Equal(2, Campo(main, "ds_plantillas").lista_numeros.Rows.Count)
             Llamar(main, "btnVaciarLista_Click", Nothing, EventArgs.Empty)
             Assert.Empty(Campo(main, "ds_plantillas").lista_numeros.Rows)
+        End Using
+        ' A user with no lists: both buttons leave, with no list to change.
+        Using dialogos As New Dialogos(), main = NuevaMain(NuevoUsuario())
+            Llamar(main, "Button1_Click", Nothing, EventArgs.Empty)
+            Llamar(main, "btnVaciarLista_Click", Nothing, EventArgs.Empty)
+            Assert.Empty(dialogos.Vistos)
         End Using
     End Sub
 

@@ -298,6 +298,10 @@ Namespace My
         Public WriteOnly Property ConnectionString() As String
             Set
                 My.Settings("SMSEngineConnectionString") = value
+                'Save does not store an application-scoped setting: the string is written to the program's .exe.config.
+                Dim config As Global.System.Configuration.Configuration = Global.System.Configuration.ConfigurationManager.OpenExeConfiguration(GetType(MySettings).Assembly.Location)
+                config.ConnectionStrings.ConnectionStrings("SMSengine_cliente.My.MySettings.SMSEngineConnectionString").ConnectionString = value
+                config.Save()
                 My.Settings.Save()
             End Set
         End Property
