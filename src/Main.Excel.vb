@@ -20,19 +20,17 @@ Partial Public Class Main
         Dim contadorColumnas As Int32
         Dim filaIgnorada As Int32
 
-        Dim cell2 As XLCell
-        Dim cell3 As XLCell
+        Dim cellTelefono As XLCell
+        Dim cellColumna As XLCell
         Dim cellFecha As XLCell = Nothing
         Dim textoFinal As String
         Dim nombreColumna As String = String.Empty
         Dim valorPlantilla As String = String.Empty
 
-        Dim fechaStr As String
         Dim fechaDate As DateTime
 
 
         Dim Telefono As String
-        Dim Mensaje As String
         Dim MensajeRecortado As String
         Dim fechaDatetime As DateTime
 
@@ -42,16 +40,11 @@ Partial Public Class Main
         Dim columnaFecha As Integer = CInt(Me.num_columnaFechas.Value - 1)
         Dim columnamensaje As Integer = CInt(Me.num_columnamensajes.Value - 1)
 
-        Dim regexsoloNumeros As Regex
-        regexsoloNumeros = New Regex("[^0-9]+")
-
 
         ' Define the formats you need here, if you have a preferred format, place it at the top of the list
         '(these are some samples you can adjust to your liking):
         Dim expectedFormats As String() = New String() {"d/MM/yyyy", "dd/MM/yyyy", "dd/M/yyyy", "d/M/yyyy", "d-MM-yyyy", "dd-MM-yyyy", "dd-M-yyyy", "d-M-yyyy"}
-        Dim jj As Int32 = 0
-
-        Dim ii As Int32 = 0
+        Dim longitudConEmpresa As Int32 = 0
 
         grid_previewMensajes.Rows.Count = My.Settings.limite_filas_pruebas
         Try
@@ -65,8 +58,6 @@ Partial Public Class Main
 
 
             Dim filas_fijas As Integer = _flex_excel.Rows.Fixed
-            Dim columnas_fijas As Integer = _flex_excel.Cols.Fixed
-            Dim total_filas As Integer = 100
             ' Starts at 1 so row 0 of the output grids stays free for the captions. When the loop
             ' ends it is one more than the number of messages.
             Me.contGridMensajes = 1
@@ -90,11 +81,11 @@ Partial Public Class Main
                 ' template.
                 textoFinal = txtTextoMensaje.Text
                 'leemos datos del .xls
-                cell2 = sheet.GetCell(contadorFilas, columnaTelefono)
+                cellTelefono = sheet.GetCell(contadorFilas, columnaTelefono)
 
                 ' A row with no phone cell is dropped silently. It is not counted as an error or
                 ' as ignored, and it takes no output number.
-                If IsNothing(cell2) Then
+                If IsNothing(cellTelefono) Then
                     Continue For
                 End If
 
@@ -112,21 +103,20 @@ Partial Public Class Main
                         ' <columna2>" takes the second column's value.
                         nombreColumna = "<columna" & (contadorColumnas + 1).ToString & ">"
 
-                        cell3 = sheet.GetCell(contadorFilas, contadorColumnas)
-                        If Not (cell3 Is Nothing) Then
+                        cellColumna = sheet.GetCell(contadorFilas, contadorColumnas)
+                        If Not (cellColumna Is Nothing) Then
 
                             ' Day-first dates in any listed form are rewritten as dd/MM/yyyy. For
                             ' example "5-3-2024" becomes "05/03/2024". Other values are inserted
                             ' as their text.
-                            If (DateTime.TryParseExact(cell3.Value, expectedFormats, CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.AllowWhiteSpaces, fechaDate)) Then
-                                fechaStr = fechaDate.ToString("dd/MM/yyyy")
-                                valorPlantilla = fechaStr
+                            If (DateTime.TryParseExact(cellColumna.Value, expectedFormats, CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.AllowWhiteSpaces, fechaDate)) Then
+                                valorPlantilla = fechaDate.ToString("dd/MM/yyyy")
 
                             Else
 
 
-                                If Not (cell3.Value Is Nothing) Then
-                                    valorPlantilla = cell3.Value.ToString
+                                If Not (cellColumna.Value Is Nothing) Then
+                                    valorPlantilla = cellColumna.Value.ToString
                                 Else
                                     valorPlantilla = String.Empty
                                 End If
@@ -147,26 +137,25 @@ Partial Public Class Main
 
                     ' In column mode the whole message is that cell's value, and no placeholders
                     ' are replaced. A missing cell leaves the text empty.
-                    cell3 = sheet.GetCell(contadorFilas, columnamensaje)
-                    textoFinal = If(cell3 Is Nothing, String.Empty, cell3.Value)
+                    cellColumna = sheet.GetCell(contadorFilas, columnamensaje)
+                    textoFinal = If(cellColumna Is Nothing, String.Empty, cellColumna.Value)
 
                 End If
 
                 If (My.Settings.licVersion = "PYME") Then
                     ' Length after the company name is appended with one space, measured before
                     ' Trim. Example: a 150-character text and a 10-character name give 161. Only
-                    ' this branch sets jj, and the length check below uses it.
-                    jj = textoFinal.Length + My.Settings.Empresa.ToString.Length + 1
+                    ' this branch sets longitudConEmpresa, and the length check below uses it.
+                    longitudConEmpresa = textoFinal.Length + My.Settings.Empresa.ToString.Length + 1
                     textoFinal = textoFinal.Trim & " " & My.Settings.Empresa
                 End If
 
 
                 'Preparamos los mensajes
-                Mensaje = textoFinal
                 ' Stays the full text unless the length check below shortens it.
                 MensajeRecortado = textoFinal
 
-                Telefono = cell2.Value
+                Telefono = cellTelefono.Value
 
 
                 If chkVerificarDatos.Checked = True Then
@@ -174,17 +163,17 @@ Partial Public Class Main
                     ' After 50 recorded errors, later rows skip every check below and go through
                     ' with the phone, date and text as read.
                     If Me.contErrores < 50 Then
-                        If Not (cell2 Is Nothing) Then
-                            Telefono = cell2.Value
-                            Dim myString As String = cell2.Value
+                        If Not (cellTelefono Is Nothing) Then
+                            Telefono = cellTelefono.Value
+                            Dim telefonoOriginal As String = cellTelefono.Value
 
                             ' Removes every non-digit. "+54 (11) 1234" becomes "54111234". The row
                             ' is kept with the cleaned number unless nothing is left.
                             Telefono = Regex.Replace(Telefono, "[^\d]+", "")
-                            If (myString.Length <> Telefono.Length) Then
+                            If (telefonoOriginal.Length <> Telefono.Length) Then
 
                                 contErrores += 1
-                                grid_errores.Item(contErrores, 1) = "Error fila:" & contadorFilas + 1 & " Teléfono incorrecto, se limpiaron caracteres. Teléfono Original:" & myString & " Corregido:" & Telefono
+                                grid_errores.Item(contErrores, 1) = "Error fila:" & contadorFilas + 1 & " Teléfono incorrecto, se limpiaron caracteres. Teléfono Original:" & telefonoOriginal & " Corregido:" & Telefono
                                 ' Nothing is left after cleaning. The error is already logged, so
                                 ' the row is only counted as ignored.
                                 If Telefono.Length = 0 Then
@@ -198,7 +187,7 @@ Partial Public Class Main
                             If Telefono.Length = 0 Then
                                 contIgnorados += 1
                                 contErrores += 1
-                                grid_errores.Item(contErrores, 1) = "Error fila:" & contadorFilas + 1 & " Sin numero de telefono para esta fila. Teléfono Original:" & myString & " Corregido:" & Telefono
+                                grid_errores.Item(contErrores, 1) = "Error fila:" & contadorFilas + 1 & " Sin numero de telefono para esta fila. Teléfono Original:" & telefonoOriginal & " Corregido:" & Telefono
                                 Continue For
                             End If
                         End If
@@ -216,7 +205,7 @@ Partial Public Class Main
 
                         End If
 
-                        If (jj > My.Settings.limiteTextoMensaje) Then
+                        If (longitudConEmpresa > My.Settings.limiteTextoMensaje) Then
                             MensajeRecortado = recortarTexto(textoFinal)
                             contErrores += 1
                             grid_errores.Item(contErrores, 1) = "Error en fila:" & contadorFilas + 1 & " - Texto demasiado largo, se recortó :" & (textoFinal.Length + My.Settings.Empresa.ToString.Length + 1 - My.Settings.limiteTextoMensaje).ToString & " caracteres"
