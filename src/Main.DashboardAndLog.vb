@@ -9,14 +9,14 @@ Partial Public Class Main
             ' The selected value is the template text itself, since it is what gets copied into
             ' txtTextoMensaje.
             Dim miTexto As String = listPlantillas.SelectedValue
-            ' When flag is True the confirmation is skipped and flag is cleared, so the skip
-            ' covers only one committed selection; the next one asks again.
-            If flag = False Then
+            ' When ignorarSeleccionPlantilla is True the selection is ignored and the flag is
+            ' cleared, so the skip covers only one committed selection; the next one asks again.
+            If ignorarSeleccionPlantilla = False Then
                 If (MessageBox.Show(miTexto, "Confirme la carga de la plantilla", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes) Then
                     txtTextoMensaje.Text = miTexto
                 End If
             Else
-                flag = False
+                ignorarSeleccionPlantilla = False
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error: al seleccionar plantilla", MessageBoxButtons.OK, MessageBoxIcon.Error)

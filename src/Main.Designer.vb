@@ -141,14 +141,14 @@ Partial Class Main
         Me.lblIgnorados = New System.Windows.Forms.Label()
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
         Me.lblCargados = New System.Windows.Forms.LinkLabel()
-        Me.lbl = New System.Windows.Forms.LinkLabel()
+        Me.link_vermensajes = New System.Windows.Forms.LinkLabel()
         Me.grpTextoMensaje = New System.Windows.Forms.GroupBox()
         Me.txtTextoMensaje = New C1.Win.C1Input.C1TextBox()
         Me.lbl_caracteresRestantes = New System.Windows.Forms.Label()
         Me.guardarPlantilla = New System.Windows.Forms.LinkLabel()
         Me.chkUsarPlantilla = New System.Windows.Forms.CheckBox()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.LinkLabel3 = New System.Windows.Forms.LinkLabel()
+        Me.link_verdatos = New System.Windows.Forms.LinkLabel()
         Me.grp_plantilla = New System.Windows.Forms.GroupBox()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.listPlantillas = New Syncfusion.Windows.Forms.Tools.MultiColumnComboBox()
@@ -240,7 +240,7 @@ Partial Class Main
         Me.C1SplitterPanel2 = New C1.Win.C1SplitContainer.C1SplitterPanel()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.btnVaciarLista = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnEliminarDuplicados = New System.Windows.Forms.Button()
         Me.NavigatorListasNumeros = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.btnNuevoListasNumeros1 = New System.Windows.Forms.ToolStripButton()
         Me.ListanumerosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -1820,7 +1820,7 @@ Partial Class Main
         Me.tab_plantilladelmensaje.Controls.Add(Me.pnl_notificError)
         Me.tab_plantilladelmensaje.Controls.Add(Me.FlowLayoutPanel1)
         Me.tab_plantilladelmensaje.Controls.Add(Me.grpTextoMensaje)
-        Me.tab_plantilladelmensaje.Controls.Add(Me.LinkLabel3)
+        Me.tab_plantilladelmensaje.Controls.Add(Me.link_verdatos)
         Me.tab_plantilladelmensaje.Controls.Add(Me.grp_plantilla)
         Me.tab_plantilladelmensaje.Controls.Add(Me.GroupBox2)
         Me.tab_plantilladelmensaje.Controls.Add(Me.grid_previewMensajes)
@@ -1875,7 +1875,7 @@ Partial Class Main
         '
         Me.FlowLayoutPanel1.BackColor = System.Drawing.Color.Transparent
         Me.FlowLayoutPanel1.Controls.Add(Me.lblCargados)
-        Me.FlowLayoutPanel1.Controls.Add(Me.lbl)
+        Me.FlowLayoutPanel1.Controls.Add(Me.link_vermensajes)
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(208, 294)
         Me.FlowLayoutPanel1.Margin = New System.Windows.Forms.Padding(2)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
@@ -1895,18 +1895,18 @@ Partial Class Main
         Me.lblCargados.TabStop = True
         Me.lblCargados.Text = "Se cargaron X mensajes"
         '
-        'lbl
+        'link_vermensajes
         '
-        Me.lbl.AutoSize = True
-        Me.lbl.BackColor = System.Drawing.Color.Transparent
-        Me.lbl.Location = New System.Drawing.Point(150, 0)
-        Me.lbl.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.lbl.Name = "lbl"
-        Me.lbl.Size = New System.Drawing.Size(115, 13)
-        Me.lbl.TabIndex = 19
-        Me.lbl.TabStop = True
-        Me.lbl.Text = "Ver todos los mensajes"
-        Me.lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.link_vermensajes.AutoSize = True
+        Me.link_vermensajes.BackColor = System.Drawing.Color.Transparent
+        Me.link_vermensajes.Location = New System.Drawing.Point(150, 0)
+        Me.link_vermensajes.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.link_vermensajes.Name = "link_vermensajes"
+        Me.link_vermensajes.Size = New System.Drawing.Size(115, 13)
+        Me.link_vermensajes.TabIndex = 19
+        Me.link_vermensajes.TabStop = True
+        Me.link_vermensajes.Text = "Ver todos los mensajes"
+        Me.link_vermensajes.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'grpTextoMensaje
         '
@@ -1991,18 +1991,18 @@ Partial Class Main
         Me.Label10.TabIndex = 25
         Me.Label10.Text = "caracteres restantes"
         '
-        'LinkLabel3
+        'link_verdatos
         '
-        Me.LinkLabel3.AutoSize = True
-        Me.LinkLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.LinkLabel3.Location = New System.Drawing.Point(193, 162)
-        Me.LinkLabel3.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.LinkLabel3.Name = "LinkLabel3"
-        Me.LinkLabel3.Size = New System.Drawing.Size(97, 13)
-        Me.LinkLabel3.TabIndex = 26
-        Me.LinkLabel3.TabStop = True
-        Me.LinkLabel3.Text = "Ver todos los datos"
-        Me.LinkLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.link_verdatos.AutoSize = True
+        Me.link_verdatos.BackColor = System.Drawing.Color.Transparent
+        Me.link_verdatos.Location = New System.Drawing.Point(193, 162)
+        Me.link_verdatos.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.link_verdatos.Name = "link_verdatos"
+        Me.link_verdatos.Size = New System.Drawing.Size(97, 13)
+        Me.link_verdatos.TabIndex = 26
+        Me.link_verdatos.TabStop = True
+        Me.link_verdatos.Text = "Ver todos los datos"
+        Me.link_verdatos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'grp_plantilla
         '
@@ -3136,7 +3136,7 @@ Partial Class Main
         '
         Me.GroupBox3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right),System.Windows.Forms.AnchorStyles)
         Me.GroupBox3.Controls.Add(Me.btnVaciarLista)
-        Me.GroupBox3.Controls.Add(Me.Button1)
+        Me.GroupBox3.Controls.Add(Me.btnEliminarDuplicados)
         Me.GroupBox3.Location = New System.Drawing.Point(524, 28)
         Me.GroupBox3.Margin = New System.Windows.Forms.Padding(2)
         Me.GroupBox3.Name = "GroupBox3"
@@ -3156,15 +3156,15 @@ Partial Class Main
         Me.btnVaciarLista.Text = "Vaciar Lista"
         Me.btnVaciarLista.UseVisualStyleBackColor = true
         '
-        'Button1
+        'btnEliminarDuplicados
         '
-        Me.Button1.Location = New System.Drawing.Point(4, 20)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(68, 43)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "Eliminar duplicados"
-        Me.Button1.UseVisualStyleBackColor = true
+        Me.btnEliminarDuplicados.Location = New System.Drawing.Point(4, 20)
+        Me.btnEliminarDuplicados.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnEliminarDuplicados.Name = "btnEliminarDuplicados"
+        Me.btnEliminarDuplicados.Size = New System.Drawing.Size(68, 43)
+        Me.btnEliminarDuplicados.TabIndex = 0
+        Me.btnEliminarDuplicados.Text = "Eliminar duplicados"
+        Me.btnEliminarDuplicados.UseVisualStyleBackColor = true
         '
         'NavigatorListasNumeros
         '
@@ -4157,7 +4157,7 @@ Partial Class Main
     Friend WithEvents lblColumnaFechas As Label
     Friend WithEvents Label4 As Label
     Friend WithEvents tab_mensajesparaenviar As C1.Win.C1Command.C1DockingTabPage
-    Friend WithEvents lbl As LinkLabel
+    Friend WithEvents link_vermensajes As LinkLabel
     Friend WithEvents grid_mensajesparaenviar As C1.Win.C1FlexGrid.C1FlexGrid
     Friend WithEvents lblErrores2 As Label
     Friend WithEvents Label8 As Label
@@ -4168,7 +4168,7 @@ Partial Class Main
     Friend WithEvents lblErrores As Label
     Friend WithEvents lbl_caracteresRestantes As Label
     Friend WithEvents Label10 As Label
-    Friend WithEvents LinkLabel3 As LinkLabel
+    Friend WithEvents link_verdatos As LinkLabel
     Friend WithEvents GroupBox2 As GroupBox
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents chkUsarPlantilla As CheckBox
@@ -4290,7 +4290,7 @@ Partial Class Main
     Friend WithEvents lblUltimaCarga As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents btnVaciarLista As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnEliminarDuplicados As System.Windows.Forms.Button
     Private WithEvents RibbonLabel5 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents RibbonGroup10 As C1.Win.C1Ribbon.RibbonGroup
     Friend WithEvents enviandoIdMensaje As C1.Win.C1Ribbon.RibbonNumericBox

@@ -227,15 +227,15 @@ Partial Public Class Main
         mostrarEstadoConexion(testConexion())
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+    Private Sub link_verdatos_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_verdatos.LinkClicked
         C1DockingTab2.SelectedTab = tab_datosdelarchivo
     End Sub
 
-    Private Sub lbl_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbl.LinkClicked
+    Private Sub link_vermensajes_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_vermensajes.LinkClicked
         C1DockingTab2.SelectedTab = tab_mensajesparaenviar
     End Sub
 
-    Private Sub EliminarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEliminarCarga.Click
+    Private Sub mnuEliminarCarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEliminarCarga.Click
         Try
             Dim fila As System.Data.DataRowView
             Dim dr As DataRow
@@ -375,7 +375,6 @@ Partial Public Class Main
         Dim fila As System.Data.DataRowView
         Dim dr As DataRow
         Dim id As Integer      'id de la fila actual
-        Dim cont As Integer    'cantidad de elementos de la cola a eliminar
         Dim errorcode, affectedrows As Integer
 
         Try
@@ -413,7 +412,7 @@ Partial Public Class Main
     Private Sub guardarPlantilla_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles guardarPlantilla.LinkClicked
         Try
             If MessageBox.Show("Esta seguro de guardar esta plantilla?", "Guardar la plantilla?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                flag = True
+                ignorarSeleccionPlantilla = True
                 ' New templates from this screen are stored with the type "Excel" for the current
                 ' user.
                 Me.qplantillas.InsertPlantilla(txtTextoMensaje.Text, "Excel", My.Settings.idusuario)
@@ -526,7 +525,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnEliminarDuplicados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminarDuplicados.Click
         ' With no lists the position is -1, with no list to change.
         If ListasBindingSource.Position < 0 Then Exit Sub
         If MessageBox.Show(" Eliminar números DUPLICADOS de la lista: " & NombreTextBox.Text, _

@@ -29,7 +29,7 @@ Partial Public Class Main
     Private contIgnorados As Integer
     Private contGridMensajes As Integer
 
-    Private flag As Boolean 'Permite controlar el relleno de los datos del gridview de mensajes en el visualizador de excel
+    Private ignorarSeleccionPlantilla As Boolean 'Tras guardar una plantilla, la siguiente selección en listPlantillas se ignora
 
 #Region "COMPONENTS"
 

@@ -161,7 +161,7 @@ Public Class MainTests
             Assert.Contains("Se procesaron 1 mensajes.", dialogos.ToString())
 
             Elegir(main.gridCargados, carga)
-            Llamar(main, "EliminarToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Llamar(main, "mnuEliminarCarga_Click", Nothing, EventArgs.Empty)
             Assert.Null(Estado(cancelado))
             Assert.Equal("ENVIADO", Estado(enviado))
             Assert.Contains("Se eliminaron 1 mensajes.", dialogos.ToString())
@@ -206,14 +206,14 @@ Public Class MainTests
             Assert.Equal("Total Numeros: 3", main.lblContNumeros.Text)
             Assert.StartsWith("Ultima Carga: " & Today.ToShortDateString, main.lblUltimaCarga.Text)
 
-            Llamar(main, "Button1_Click", Nothing, EventArgs.Empty)
+            Llamar(main, "btnEliminarDuplicados_Click", Nothing, EventArgs.Empty)
             Assert.Equal(2, Campo(main, "ds_plantillas").lista_numeros.Rows.Count)
             Llamar(main, "btnVaciarLista_Click", Nothing, EventArgs.Empty)
             Assert.Empty(Campo(main, "ds_plantillas").lista_numeros.Rows)
         End Using
         ' A user with no lists: both buttons leave, with no list to change.
         Using dialogos As New Dialogos(), main = NuevaMain(NuevoUsuario())
-            Llamar(main, "Button1_Click", Nothing, EventArgs.Empty)
+            Llamar(main, "btnEliminarDuplicados_Click", Nothing, EventArgs.Empty)
             Llamar(main, "btnVaciarLista_Click", Nothing, EventArgs.Empty)
             Assert.Empty(dialogos.Vistos)
         End Using
