@@ -80,7 +80,7 @@ Namespace C1.Win.C1FlexGrid
 
         Private ReadOnly Property View As DataGridViewRow
             Get
-                Return If(index < grid.Rows.Fixed, Nothing, grid.Rows_(index - grid.Rows.Fixed))
+                Return If(index < grid.Rows.Fixed, Nothing, grid.ViewRow(index - grid.Rows.Fixed))
             End Get
         End Property
 
@@ -279,7 +279,7 @@ Namespace C1.Win.C1FlexGrid
             AddHandler CurrentCellChanged, AddressOf MoveBindingPosition
         End Sub
 
-        Friend ReadOnly Property Rows_(index As Integer) As DataGridViewRow
+        Friend ReadOnly Property ViewRow(index As Integer) As DataGridViewRow
             Get
                 Return MyBase.Rows(index)
             End Get

@@ -31,7 +31,7 @@ Namespace Microsoft.Office.Interop.Excel
         ''' <summary>The sheets, numbered from 1.</summary>
         Public ReadOnly Property Sheets As New Sheets(Me)
 
-        Friend ReadOnly Property Book_ As C1XLBook
+        Friend ReadOnly Property XLBook As C1XLBook
             Get
                 Return book
             End Get
@@ -50,13 +50,13 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public ReadOnly Property Count As Integer
             Get
-                Return owner.Book_.Sheets.Count
+                Return owner.XLBook.Sheets.Count
             End Get
         End Property
 
         Default Public ReadOnly Property Item(index As Object) As Worksheet
             Get
-                Return New Worksheet(owner.Book_.Sheets(CInt(index) - 1))
+                Return New Worksheet(owner.XLBook.Sheets(CInt(index) - 1))
             End Get
         End Property
     End Class
