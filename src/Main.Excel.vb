@@ -321,7 +321,7 @@ Partial Public Class Main
 
 #End Region
 
-    Private Sub VistaPrevia10(ByVal flex As C1FlexGrid, ByVal sheet As XLSheet, ByVal fixedCells As Boolean)
+    Private Sub VistaPreviaHoja(ByVal flex As C1FlexGrid, ByVal sheet As XLSheet, ByVal fixedCells As Boolean)
 
         Dim filas_fijas As Integer = flex.Rows.Fixed
         Dim columnas_fijas As Integer = flex.Cols.Fixed

@@ -19,7 +19,7 @@ Partial Public Class Main
         Try
             _Book.Load(archivo)
             LoadSheet(_flex_excel, _Book.Sheets(0), True)
-            VistaPrevia10(grid_previewExcel, _Book.Sheets(0), True)
+            VistaPreviaHoja(grid_previewExcel, _Book.Sheets(0), True)
 
             My.Settings.archivo = archivo
             txt_archivo_excel.Text = archivo
